@@ -147,7 +147,6 @@ Public Class CalculoAnguloHorario
 
 
         Dim dia_observ_def As Decimal
-        Dim hora_Tiempo_Universal, minuto_Tiempo_Universal As Integer
         Dim segundo_TU As Integer
         Dim GAE, GA0, GAH As Decimal
         Dim TS0, T As Decimal
@@ -161,7 +160,7 @@ Public Class CalculoAnguloHorario
 
         'Paso 2: Determinar el valor decimal del dia de observación
 
-        dia_observ_def = dia_obs + (hora_Tiempo_Universal / 24) + (minuto_Tiempo_Universal / 1440) + (segundo_TU / 86400)
+        dia_observ_def = dia_obs + (horas_TU_obs / 24) + (minutos_TU_obs / 1440) + (segundo_TU / 86400)
 
         ' Int drops the fraction, so the Julian day sum below is taken at 0h of the date.
         dia_obs = Int(dia_observ_def)
