@@ -77,23 +77,26 @@ Public Class CalculoAnguloHorarioTests
         f.Dispose()
     End Sub
 
+    ' Fills a window, closes it, and returns the longitude and right ascension that a new window loads.
+    Private Function CerrarYReabrir(ByVal valores As String(), ByVal orientacion As Integer) As String()
+        Dim f = Abrir()
+        Rellenar(f, valores)
+        CType(f.Controls("cb_orientacion_"), ComboBox).SelectedIndex = orientacion
+        f.Close()
+        f = Abrir()
+        Dim cargados = {f.Controls("tb_gradosLong_").Text, f.Controls("tb_minutosLong_").Text, f.Controls("cb_orientacion_").Text, _
+                        f.Controls("tb_horasAR_").Text, f.Controls("tb_minutosAR_").Text}
+        f.Dispose()
+        Return cargados
+    End Function
+
     <Fact>
     Public Sub Cerrar_GuardaLongitudYAscensionRecta()
-        Dim f = Abrir()
-        Rellenar(f, {"100", "45", "1", "1", "2024", "0", "0", "7", "12"})
-        CType(f.Controls("cb_orientacion_"), ComboBox).SelectedIndex = 0
-        f.Close()
-        f = Abrir()
-        Assert.Equal({"100", "45", "Este", "7", "12"}, {f.Controls("tb_gradosLong_").Text, f.Controls("tb_minutosLong_").Text, _
-                     f.Controls("cb_orientacion_").Text, f.Controls("tb_horasAR_").Text, f.Controls("tb_minutosAR_").Text})
-        Assert.Equal(Date.UtcNow.Date, New Date(f.Controls("tb_annoObserv_").Text, f.Controls("tb_mesObserv_").Text, f.Controls("tb_diaObserv_").Text))
+        Assert.Equal({"100", "45", "Este", "7", "12"}, CerrarYReabrir({"100", "45", "1", "1", "2024", "0", "0", "7", "12"}, 0))
         ' A zero entry is not saved, and west is kept as well as east.
-        Rellenar(f, {"0", "0", "1", "1", "2024", "0", "0", "0", "0"})
-        CType(f.Controls("cb_orientacion_"), ComboBox).SelectedIndex = 1
-        f.Close()
-        f = Abrir()
-        Assert.Equal({"100", "45", "Oeste", "7", "12"}, {f.Controls("tb_gradosLong_").Text, f.Controls("tb_minutosLong_").Text, _
-                     f.Controls("cb_orientacion_").Text, f.Controls("tb_horasAR_").Text, f.Controls("tb_minutosAR_").Text})
+        Assert.Equal({"100", "45", "Oeste", "7", "12"}, CerrarYReabrir({"0", "0", "1", "1", "2024", "0", "0", "0", "0"}, 1))
+        Dim f = Abrir()
+        Assert.Equal(Date.UtcNow.Date, New Date(f.Controls("tb_annoObserv_").Text, f.Controls("tb_mesObserv_").Text, f.Controls("tb_diaObserv_").Text))
         f.Dispose()
     End Sub
 
