@@ -31,6 +31,11 @@ Public Class CalculoAnguloHorarioTests
         End Try
     End Sub
 
+    ' Raises an event of a control through its protected On method, as a click or a key press does.
+    Private Sub Disparar(ByVal control As Control, ByVal metodo As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, New Object() {e})
+    End Sub
+
     <Theory>
     <InlineData("16", "30", 1, "15", "1", "2024", "20", "0", "5", "30", "21h 3m", "22h 57m")>
     <InlineData("3", "41", 0, "20", "6", "2025", "22", "15", "18", "36", "21h 51m", "0h 24m")>
@@ -105,8 +110,7 @@ Public Class CalculoAnguloHorarioTests
         Dim f = Abrir()
         Dim pulsar = Function(tecla As Char)
                          Dim e As New KeyPressEventArgs(tecla)
-                         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-                             .Invoke(f.Controls("tb_gradosLong_"), New Object() {e})
+                         Disparar(f.Controls("tb_gradosLong_"), "OnKeyPress", e)
                          Return e.Handled
                      End Function
         Assert.True(pulsar("a"c))
@@ -118,8 +122,7 @@ Public Class CalculoAnguloHorarioTests
     Public Sub PulsarLogo_AbreAcercaDeYAceptarLaCierra()
         Dim f = Abrir()
         Dim acerca As Form = Nothing
-        ConVentanaModal(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-                                  .Invoke(f.Controls("imgLogo"), New Object() {EventArgs.Empty}), _
+        ConVentanaModal(Sub() Disparar(f.Controls("imgLogo"), "OnClick", EventArgs.Empty), _
                         Sub(ventana)
                             acerca = ventana
                             CType(ventana.Controls("bt_Aceptar"), Button).PerformClick()
