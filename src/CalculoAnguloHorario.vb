@@ -236,19 +236,22 @@ Public Class CalculoAnguloHorario
             GA0 = AH_TU_decimal - Math.Abs(AH)
         End If
 
-        GA0 = Math.Abs(GA0)
+        ' GA0 is wrapped by 24 h into 0–24 h: it can fall below 0 or above 48.
+        Do While GA0 < 0
+            GA0 = GA0 + 24
+        Loop
 
-        ' Only one 24 h wrap is taken off after the absolute value.
-        If GA0 > 24 Then
+        Do While GA0 > 24
             GA0 = GA0 - 24
-        End If
+        Loop
 
         ' 0.1166 h is about 7 minutes. Inside that window the object is reported as in transit.
         If Math.Abs(AH_TU_decimal - GA0) <= 0.1166 Then
             lb_transito_.Text = "Objeto celeste en tránsito"
         ElseIf Math.Abs(AH_TU_decimal - GA0) > 0.1166 Then
             ' Rounds to the nearest minute. GA0 = 3.75 gives "3h 45m".
-            lb_transito_.Text = Int(GA0) & "h " & Int((Math.Abs(GA0) - Int(GA0)) * 60 + 0.5) & "m"
+            ' Rounding up to 60 minutes carries into the hour, as for the hour angle below.
+            lb_transito_.Text = Int(GA0 + 0.5 / 60) Mod 24 & "h " & Int((Math.Abs(GA0) - Int(GA0)) * 60 + 0.5) Mod 60 & "m"
         End If
 
         AH_TU_decimal = horas_TU_obs + (minutos_TU_obs / 60)

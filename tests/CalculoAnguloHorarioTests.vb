@@ -42,6 +42,8 @@ Public Class CalculoAnguloHorarioTests
     <InlineData("3", "41", 0, "20", "6", "2025", "22", "15", "18", "27.4", "22h 0m", "0h 15m")>
     <InlineData("16", "30", 1, "15", "1", "2024", "20", "0", "2", "33.2", "0h 0m", "Objeto celeste en tránsito")>
     <InlineData("16", "30", 1, "15", "3", "1500", "20", "0", "5", "30", "1h 35m", "18h 25m")>
+    <InlineData("150", "0", 0, "15", "9", "2024", "0", "0", "0", "0", "9h 38m", "14h 22m")>
+    <InlineData("150", "0", 1, "15", "1", "2024", "0", "0", "23", "0", "22h 36m", "1h 24m")>
     Public Sub Calcular_DaAnguloHorarioYTransito(ByVal grados As String, ByVal minutos As String, ByVal orientacion As Integer, _
             ByVal dia As String, ByVal mes As String, ByVal anno As String, ByVal horaTU As String, ByVal minutosTU As String, _
             ByVal horaAR As String, ByVal minutosAR As String, ByVal anguloHorario As String, ByVal transito As String)
