@@ -284,7 +284,7 @@ Public Class CalculoAnguloHorario
         HH = Int(HORAS)
         ' HH - HORAS is negative, and Int rounds down. HORAS = 22.75 gives -45 + 0.5 = -44.5, Int
         ' gives -45, and Abs gives 45.
-        MM = Math.Abs(Int(CType(((HH - HORAS) * 60 + 0.5), Double)))
+        MM = Math.Abs(Int((HH - HORAS) * 60 + 0.5))
 
         ' Rounding can reach 60 minutes, which carries into the hour. That hour may then reach 24
         ' and is shown as 0.
